@@ -175,7 +175,7 @@ Public Class Form1
     End Sub
 
     Private Sub Preview(ByVal Путь_к_сету As String)
-        Путь_к_сету = Путь_к_сету + "\Preview"
+        Путь_к_сету = IO.Path.Combine(Путь_к_сету, "Preview")
         количество_изображений = 0
         If System.IO.Directory.Exists(Путь_к_сету) Then
             Dim x As String

@@ -19,8 +19,8 @@ Module Module1
     Public simroot As String = ""
 
     Public setrootpath As String = Application.StartupPath
-    Public Оригинальные_текстуры_FSX As String = setrootpath + "\ORIGINAL_FSX" 'путь хранения текстур с оригинального сета
-    Public Оригинальные_текстуры_P3D As String = setrootpath + "\ORIGINAL_P3D" 'путь хранения текстур с оригинального сета
+    Public Оригинальные_текстуры_FSX As String = IO.Path.Combine(setrootpath, "ORIGINAL_FSX") 'путь хранения текстур с оригинального сета
+    Public Оригинальные_текстуры_P3D As String = IO.Path.Combine(setrootpath, "ORIGINAL_P3D") 'путь хранения текстур с оригинального сета
 
     Public путь_к_сету As String = "" 'название папки сета на диске (которая открывается при начале установки)
     Public Копируемая_папка As String = ""
