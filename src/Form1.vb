@@ -51,19 +51,6 @@ Public Class Form1
             If simroot_FSX = "" And simroot_P3D <> "" Then ListView1.Items(выбран_P3D).Selected = True        'устанавливаем предыдущий выбранный сет в ListView1
             If simroot_FSX <> "" And simroot_P3D = "" Then ListView1.Items(выбран_FSX).Selected = True        'устанавливаем предыдущий выбранный сет в ListView1
         End If
-        'Проверяем на наличие симулятора FSX или P3D, а также  наличие обоих симуляторов
-        If simroot_FSX <> "" Then                                               'если путь к симулятору прочитан и есть, то устанавливаем рабочей папкой FSX
-            simroot = simroot_FSX
-        Else                                                                    'если путь к симулятору не найден, то устанавливаем рабочей папкой P3D
-            simroot = simroot_P3D
-            ' This branch also runs when neither path is known, and the shaders checkbox becomes
-            ' visible then too.
-            CheckBox_Shaders_P3D.Visible = True                                 'делаем видимой возможность очистить Shaders после установки сета (только актуально для P3D)
-        End If
-        If simroot_P3D <> "" And simroot_FSX <> "" Then
-            GroupBox_FSX_или_P3D.Visible = True                                 'если найдены 2 симулятора разных версий, то делаем видимым возможность выбрать симулятор для установки сета
-            CheckBox_Shaders_P3D.Visible = True                                 'делаем видимой возможность очистить Shaders после установки сета (только актуально для P3D)
-        End If
         Dim ответ As MsgBoxResult
 
         If simroot_FSX <> "" Then
@@ -111,14 +98,34 @@ Public Class Form1
                 End Select
             End If
         End If
-        ' This runs after both backup prompts and replaces whatever they set. Only the FSX backup
-        ' folder is checked here.
-        If System.IO.Directory.Exists(Оригинальные_текстуры_FSX) Then
+        Папка_симулятора()
+        ListView1.Focus()
+        форма_загрузилась = True
+    End Sub
+
+    ''' <summary>
+    ''' Derives the folder in use (simroot), the FSX/P3D choice, the Shaders box and the restore
+    ''' button from simroot_FSX / simroot_P3D: at start, after the backup prompts, and after folder setup.
+    ''' </summary>
+    Private Sub Папка_симулятора()
+        'Проверяем на наличие симулятора FSX или P3D, а также  наличие обоих симуляторов
+        If simroot_FSX <> "" And RadioButton_FSX.Checked Then                   'если путь к симулятору прочитан и есть, то устанавливаем рабочей папкой FSX
+            simroot = simroot_FSX
+        Else                                                                    'если путь к симулятору не найден, то устанавливаем рабочей папкой P3D
+            simroot = simroot_P3D
+            ' This branch also runs when neither path is known, and the shaders checkbox becomes
+            ' visible then too.
+            CheckBox_Shaders_P3D.Visible = True                                 'делаем видимой возможность очистить Shaders после установки сета (только актуально для P3D)
+        End If
+        If simroot_P3D <> "" And simroot_FSX <> "" Then
+            GroupBox_FSX_или_P3D.Visible = True                                 'если найдены 2 симулятора разных версий, то делаем видимым возможность выбрать симулятор для установки сета
+            CheckBox_Shaders_P3D.Visible = True                                 'делаем видимой возможность очистить Shaders после установки сета (только актуально для P3D)
+        End If
+        ' The restore button follows the backup folder of the simulator in use.
+        If System.IO.Directory.Exists(If(simroot = simroot_FSX, Оригинальные_текстуры_FSX, Оригинальные_текстуры_P3D)) Then
             Button_Восстановить_оригиналы.Enabled = True
         Else : Button_Восстановить_оригиналы.Enabled = False
         End If
-        ListView1.Focus()
-        форма_загрузилась = True
     End Sub
 
     Private Sub Настройка_папок()
@@ -191,7 +198,7 @@ Public Class Form1
             End If
         Else : PictureBox1.BackgroundImage = Nothing
         End If
-        If количество_изображений > 0 Then
+        If количество_изображений > 1 Then
             Button_next.Enabled = True
         Else : Button_next.Enabled = False
         End If
@@ -309,6 +316,7 @@ Public Class Form1
         ' Removes the saved paths and set numbers before the folder dialog opens.
         IO.File.Delete(Файл_настроек)
         Настройка_папок()
+        Папка_симулятора()
     End Sub
 
     Private Sub Button_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_help.Click
