@@ -11,6 +11,13 @@ Module Helpers
     Public Const P3Dv2_HKCU As String = "HKEY_CURRENT_USER\Software\Lockheed Martin\Prepar3D v2"
     Public Const P3Dv3_HKLM As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lockheed Martin\Prepar3D v3"
 
+    ''' <summary>
+    ''' Module1's paths as it made them at start from the program folder, appdata and LOCALAPPDATA;
+    ''' each test moves them into a folder of its own, keeping what Module1 put after those roots.
+    ''' </summary>
+    Private ReadOnly Program_folder As String = setrootpath
+    Private ReadOnly Made_at_start As String() = {Оригинальные_текстуры_FSX, Оригинальные_текстуры_P3D, Appfolder, Файл_настроек, P3D_v2_user, P3D_v3_user}
+
     ''' <summary>The texts of the modal windows that the last Answering met, in order.</summary>
     Public Messages As New List(Of String)
 
@@ -25,12 +32,13 @@ Module Helpers
         For Each s In sets
             Directory.CreateDirectory(Path.Combine(setrootpath, s))
         Next
-        Оригинальные_текстуры_FSX = Path.Combine(setrootpath, "ORIGINAL_FSX")
-        Оригинальные_текстуры_P3D = Path.Combine(setrootpath, "ORIGINAL_P3D")
-        Appfolder = Path.Combine(root, "appdata", "ZalsaVia")
-        Файл_настроек = Path.Combine(Appfolder, "Simfoldersconfig.bin")
-        P3D_v2_user = Path.Combine(root, "localappdata", "Lockheed Martin", "Prepar3D v2")
-        P3D_v3_user = Path.Combine(root, "localappdata", "Lockheed Martin", "Prepar3D v3")
+        Dim appdata = Path.Combine(root, "appdata"), localappdata = Path.Combine(root, "localappdata")
+        Оригинальные_текстуры_FSX = setrootpath & Made_at_start(0).Substring(Len(Program_folder))
+        Оригинальные_текстуры_P3D = setrootpath & Made_at_start(1).Substring(Len(Program_folder))
+        Appfolder = appdata & Made_at_start(2).Substring(Len(Environment.GetEnvironmentVariable("appdata")))
+        Файл_настроек = appdata & Made_at_start(3).Substring(Len(Environment.GetEnvironmentVariable("appdata")))
+        P3D_v2_user = localappdata & Made_at_start(4).Substring(Len(Environment.GetEnvironmentVariable("LOCALAPPDATA")))
+        P3D_v3_user = localappdata & Made_at_start(5).Substring(Len(Environment.GetEnvironmentVariable("LOCALAPPDATA")))
         simroot_FSX = "" : simroot_P3D = "" : simroot = "" : выбран_FSX = 0 : выбран_P3D = 0
         Registry.CurrentUser.DeleteSubKeyTree("Software\Microsoft\Microsoft Games", False)
         Registry.CurrentUser.DeleteSubKeyTree("Software\Lockheed Martin", False)
@@ -46,7 +54,7 @@ Module Helpers
         Return folder
     End Function
 
-    ''' <summary>Makes folder (under the program folder unless rooted) holding the named empty files.</summary>
+    ''' <summary>Makes folder (under the program folder unless rooted) holding the named files, each holding its name.</summary>
     Function Files(folder As String, ParamArray names() As String) As String
         folder = Path.Combine(setrootpath, folder)
         Directory.CreateDirectory(folder)
@@ -55,6 +63,17 @@ Module Helpers
         Next
         Return folder
     End Function
+
+    ''' <summary>Makes folder holding count preview images, the i-th of them 10 + i pixels wide.</summary>
+    Sub Images(folder As String, count As Integer)
+        folder = Path.Combine(setrootpath, folder)
+        Directory.CreateDirectory(folder)
+        For i = 1 To count
+            Using image As New System.Drawing.Bitmap(10 + i, 10)
+                image.Save(Path.Combine(folder, i & ".png"), System.Drawing.Imaging.ImageFormat.Png)
+            End Using
+        Next
+    End Sub
 
     Function Names(folder As String) As String()
         Return Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n).ToArray()
@@ -104,6 +123,27 @@ Module Helpers
         Dim form As New Form1
         Answering(Sub() form.Show(), answers)
         Return form
+    End Function
+
+    ''' <summary>Clicks the set's row in the list, as a user would: only that row stays selected.</summary>
+    Sub Choose(form As Form1, name As String)
+        For Each item As ListViewItem In form.ListView1.Items
+            item.Selected = False
+        Next
+        form.ListView1.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(1).Text = name).Selected = True
+    End Sub
+
+    Function Chosen(form As Form1) As String
+        Return form.ListView1.SelectedItems(0).SubItems(1).Text
+    End Function
+
+    ''' <summary>Reads a set number (record 3 FSX, 4 P3D) from the settings file.</summary>
+    Function Record(number As Integer) As Integer
+        Dim value As Integer
+        FileOpen(1, Файл_настроек, OpenMode.Random, , , 154)
+        FileGet(1, value, number)
+        FileClose(1)
+        Return value
     End Function
 
     Function Listed(form As Form1) As String()
