@@ -66,8 +66,7 @@ Module Helpers
 
     ''' <summary>Makes folder holding count preview images, the i-th of them 10 + i pixels wide.</summary>
     Sub Images(folder As String, count As Integer)
-        folder = Path.Combine(setrootpath, folder)
-        Directory.CreateDirectory(folder)
+        folder = Files(folder)
         For i = 1 To count
             Using image As New System.Drawing.Bitmap(10 + i, 10)
                 image.Save(Path.Combine(folder, i & ".png"), System.Drawing.Imaging.ImageFormat.Png)
@@ -144,9 +143,5 @@ Module Helpers
         FileGet(1, value, number)
         FileClose(1)
         Return value
-    End Function
-
-    Function Listed(form As Form1) As String()
-        Return form.ListView1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & " " & i.SubItems(1).Text).ToArray()
     End Function
 End Module

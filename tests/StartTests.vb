@@ -3,9 +3,9 @@ Public Class StartTests
     Public Sub Start_lists_the_set_folders_beside_the_program_numbered_without_the_backups()
         New_program_folder("Autumn", "Winter", "ORIGINAL_FSX", "ORIGINAL_P3D")
         Using form = Start(Press(DialogResult.OK), Apply)
-            Dim rows = Listed(form)
-            Assert.Equal({"1", "2"}, rows.Select(Function(r) r.Split(" "c)(0)))
-            Assert.Equal({"Autumn", "Winter"}, rows.Select(Function(r) r.Split(" "c)(1)).OrderBy(Function(n) n))
+            Dim rows = form.ListView1.Items.Cast(Of ListViewItem)
+            Assert.Equal({"1", "2"}, rows.Select(Function(r) r.Text))
+            Assert.Equal({"Autumn", "Winter"}, rows.Select(Function(r) r.SubItems(1).Text).OrderBy(Function(n) n))
         End Using
     End Sub
 
