@@ -155,7 +155,7 @@ Public Class Form1
             ListView1.Items(z).SubItems.Add(Mid(x, Len(setrootpath) + 2))     'во вторую колонку записываем имя папки сета (путь без setrootpath и "\")
             z += 1
         Next
-        If R.Count = 0 Then
+        If z = 0 Then
             MsgBox("Не найдено ни одной папки сетов. Программа Установщик должна запускаться из той же папки, в которой находятся папки с сетами.", , "Внимание!")
         Else
             Сеты_найдены = True

@@ -10,9 +10,10 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Start_without_a_set_folder_warns()
-        New_program_folder()
-        Using form = Start(Press(DialogResult.OK), Press(DialogResult.OK), Apply)
+    Public Sub Start_with_only_a_backup_folder_warns_of_no_set_folder()
+        New_program_folder("ORIGINAL_FSX")
+        Register(FSX_HKCU)
+        Using form = Start(Press(DialogResult.OK), Apply)
             Assert.StartsWith("Не найдено ни одной папки сетов.", Messages(0))
             Assert.Empty(form.ListView1.Items)
         End Using
