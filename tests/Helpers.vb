@@ -32,13 +32,15 @@ Module Helpers
         For Each s In sets
             Directory.CreateDirectory(Path.Combine(setrootpath, s))
         Next
-        Dim appdata = Path.Combine(root, "appdata"), localappdata = Path.Combine(root, "localappdata")
-        Оригинальные_текстуры_FSX = setrootpath & Made_at_start(0).Substring(Len(Program_folder))
-        Оригинальные_текстуры_P3D = setrootpath & Made_at_start(1).Substring(Len(Program_folder))
-        Appfolder = appdata & Made_at_start(2).Substring(Len(Environment.GetEnvironmentVariable("appdata")))
-        Файл_настроек = appdata & Made_at_start(3).Substring(Len(Environment.GetEnvironmentVariable("appdata")))
-        P3D_v2_user = localappdata & Made_at_start(4).Substring(Len(Environment.GetEnvironmentVariable("LOCALAPPDATA")))
-        P3D_v3_user = localappdata & Made_at_start(5).Substring(Len(Environment.GetEnvironmentVariable("LOCALAPPDATA")))
+        ' Path i as Module1 made it, with the root it was made under (from) replaced by under.
+        Dim moved = Function(i As Integer, from As String, under As String) under & Made_at_start(i).Substring(Len(from))
+        Dim appdata = Environment.GetEnvironmentVariable("appdata"), localappdata = Environment.GetEnvironmentVariable("LOCALAPPDATA")
+        Оригинальные_текстуры_FSX = moved(0, Program_folder, setrootpath)
+        Оригинальные_текстуры_P3D = moved(1, Program_folder, setrootpath)
+        Appfolder = moved(2, appdata, Path.Combine(root, "appdata"))
+        Файл_настроек = moved(3, appdata, Path.Combine(root, "appdata"))
+        P3D_v2_user = moved(4, localappdata, Path.Combine(root, "localappdata"))
+        P3D_v3_user = moved(5, localappdata, Path.Combine(root, "localappdata"))
         simroot_FSX = "" : simroot_P3D = "" : simroot = "" : выбран_FSX = 0 : выбран_P3D = 0
         Registry.CurrentUser.DeleteSubKeyTree("Software\Microsoft\Microsoft Games", False)
         Registry.CurrentUser.DeleteSubKeyTree("Software\Lockheed Martin", False)
