@@ -42,6 +42,9 @@ Public Class Form1
             FileGet(1, выбран_FSX, 3)
             FileGet(1, выбран_P3D, 4)
             FileClose(1)
+            ' A saved number past the last row (a set folder removed since) falls back to the first set.
+            If выбран_FSX >= ListView1.Items.Count Then выбран_FSX = 0
+            If выбран_P3D >= ListView1.Items.Count Then выбран_P3D = 0
         End If
         If Сеты_найдены Then
             ' The stored numbers are positions in ListView1, so they point to the same set only
@@ -186,8 +189,9 @@ Public Class Form1
         количество_изображений = 0
         If System.IO.Directory.Exists(Путь_к_сету) Then
             Dim x As String
-            ' Every file in the Preview folder is taken as an image, with no extension filter.
+            ' Only image files are taken, so a thumbnail cache or text file beside them is skipped.
             For Each x In System.IO.Directory.GetFiles(Путь_к_сету)
+                If Not {".bmp", ".gif", ".jpg", ".jpeg", ".png", ".tif", ".tiff"}.Contains(LCase(IO.Path.GetExtension(x))) Then Continue For
                 Изображения(количество_изображений) = x
                 количество_изображений += 1
             Next

@@ -25,6 +25,7 @@ Public Class SetTests
         New_program_folder("Autumn", "Single")
         Images("Autumn/Preview", 3)
         Images("Single/Preview", 1)
+        Files("Single/Preview", "Thumbs.db")
         Using form = Start(Press(DialogResult.OK), Apply)
             Choose(form, "Autumn")
             Dim widths As New List(Of Integer) From {form.PictureBox1.BackgroundImage.Width}

@@ -35,6 +35,11 @@ Public Class StartTests
             Assert.Equal({fsx, p3d}, {simroot_FSX, simroot_P3D})
             Assert.Equal("Winter", Chosen(form))
         End Using
+        ' A saved number past the last row, as after a set folder is removed, selects the first row.
+        FileOpen(1, Файл_настроек, OpenMode.Random, , , 154) : FilePut(1, 2, 3) : FileClose(1)
+        Using form = Start()
+            Assert.Equal(0, form.ListView1.SelectedIndices(0))
+        End Using
     End Sub
 
     <Fact>
