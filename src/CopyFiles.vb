@@ -26,9 +26,9 @@ Public Class CopyFiles
 
             Expansion = Path.GetExtension(Files)
 
-            ' Only an exact ".BMP" or ".bmp" extension is copied, so ".Bmp" is skipped, but every
-            ' file still advances the bar.
-            If Expansion = ".BMP" Or Expansion = ".bmp" Then
+            ' Only a ".bmp" extension, in any letter case, is copied, but every file still advances
+            ' the bar.
+            If LCase(Expansion) = ".bmp" Then
                 File.Copy(Files, Куда & "\" & FileIO.FileSystem.GetName(Files), True)
             End If
             ProgressBar1.PerformStep()
