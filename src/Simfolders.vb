@@ -31,9 +31,9 @@ Public Class Simfolders
 
         If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim s As String = FolderBrowserDialog1.SelectedPath
-            ' SelectedPath has no trailing separator, so one is added: C:\FSX is stored as
-            ' C:\FSX\.
-            simroot_FSX = s & "\"
+            ' One trailing separator is kept: C:\FSX is stored as C:\FSX\, and a drive root C:\
+            ' stays C:\.
+            simroot_FSX = s.TrimEnd("\"c) & "\"
             TextBox_FSXfolder.Text = simroot_FSX
             Button_Apply.Focus()
         End If
@@ -44,7 +44,7 @@ Public Class Simfolders
 
         If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim s As String = FolderBrowserDialog1.SelectedPath
-            simroot_P3D = s & "\"
+            simroot_P3D = s.TrimEnd("\"c) & "\"
             TextBox_P3Dfolder.Text = simroot_P3D
             Button_Apply.Focus()
         End If
@@ -60,11 +60,15 @@ Public Class Simfolders
         ' and record numbers: 1 FSX, 2 P3D, 3 and 4 the flags.
         FileOpen(1, Файл_настроек, OpenMode.Random, , , 154)
 
-        FilePut(1, simroot_FSX, 1)
-        FilePut(1, simroot_P3D, 2)
-        FilePut(1, выбран_FSX, 3)
-        FilePut(1, выбран_P3D, 4)
-        FileClose(1)
+        ' A folder path too long for its record throws; the file number is given back all the same.
+        Try
+            FilePut(1, simroot_FSX, 1)
+            FilePut(1, simroot_P3D, 2)
+            FilePut(1, выбран_FSX, 3)
+            FilePut(1, выбран_P3D, 4)
+        Finally
+            FileClose(1)
+        End Try
 
         F2.Close()
     End Sub

@@ -10,6 +10,12 @@ Public Class FolderTests
             Answering(Sub() setup.Show())
             Assert.Empty(Messages)
             Assert.Equal({fsx, p3d}, {setup.TextBox_FSXfolder.Text, setup.TextBox_P3Dfolder.Text})
+            ' A folder too long for its 154-byte record is not saved, and the next Apply still saves.
+            simroot_FSX = fsx & New String("a"c, 160)
+            Assert.Throws(Of IOException)(Sub() setup.Button_Apply.PerformClick())
+            simroot_FSX = fsx
+            setup.Button_Apply.PerformClick()
+            Assert.True(New FileInfo(Файл_настроек).Length >= 208)
         End Using
     End Sub
 
