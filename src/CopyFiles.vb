@@ -11,29 +11,27 @@ Public Class CopyFiles
     End Sub
 
     Sub Копирование_папки(ByVal Откуда As String, ByVal Куда As String)
-        Dim Files As String
+        Dim FilePath As String
         Dim FilesArray() As String = IO.Directory.GetFiles(Откуда)
         Dim I As Integer
-        Dim Expansion As String
+        Dim Extension As String
 
         I = 0
 
         ProgressBar1.Maximum = FilesArray.Count
 
-        I = 0
+        For Each FilePath In FilesArray
 
-        For Each Files In FilesArray
-
-            Expansion = Path.GetExtension(Files)
+            Extension = Path.GetExtension(FilePath)
 
             ' Only a ".bmp" extension, in any letter case, is copied, but every file still advances
             ' the bar.
-            If LCase(Expansion) = ".bmp" Then
-                File.Copy(Files, Куда & "\" & FileIO.FileSystem.GetName(Files), True)
+            If LCase(Extension) = ".bmp" Then
+                File.Copy(FilePath, Куда & "\" & FileIO.FileSystem.GetName(FilePath), True)
             End If
             ProgressBar1.PerformStep()
-            I = CInt(I + 1)
-            Label_Filename.Text = FileIO.FileSystem.GetName(Files)
+            I += 1
+            Label_Filename.Text = FileIO.FileSystem.GetName(FilePath)
             ' The copy loop blocks the message loop, so labels repaint only through Refresh.
             Label_Filename.Refresh()
             ' For example, 3 of 8 files gives CInt(37.5) = 38%.
