@@ -45,35 +45,35 @@ Module Module1
 
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Microsoft Games\Flight Simulator\10.0", "AppPath", Nothing) Is Nothing Then
         Else
-            simroot_FSX = CType(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Microsoft Games\Flight Simulator\10.0", "AppPath", Nothing), String)
+            simroot_FSX = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Microsoft\Microsoft Games\Flight Simulator\10.0", "AppPath", Nothing)
         End If
 
 
         ' Wow6432Node is the 32-bit registry view on 64-bit Windows.
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Microsoft\microsoft games\flight simulator\10.0", "SetupPath", Nothing) Is Nothing Then
         Else
-            simroot_FSX = CType(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Microsoft\microsoft games\flight simulator\10.0", "SetupPath", Nothing), String)
+            simroot_FSX = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Microsoft\microsoft games\flight simulator\10.0", "SetupPath", Nothing)
         End If
 
 
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Lockheed Martin\Prepar3D v2", "AppPath", Nothing) Is Nothing Then
         Else
-            simroot_P3D = CType(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Lockheed Martin\Prepar3D v2", "AppPath", Nothing), String)
+            simroot_P3D = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Lockheed Martin\Prepar3D v2", "AppPath", Nothing)
         End If
 
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lockheed Martin\Prepar3D v2", "SetupPath", Nothing) Is Nothing Then
         Else
-            simroot_P3D = CType(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lockheed Martin\Prepar3D v2", "SetupPath", Nothing), String)
+            simroot_P3D = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lockheed Martin\Prepar3D v2", "SetupPath", Nothing)
         End If
 
         If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Lockheed Martin\Prepar3D v3", "AppPath", Nothing) Is Nothing Then
         Else
-            simroot_P3D = CType(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Lockheed Martin\Prepar3D v3", "AppPath", Nothing), String)
+            simroot_P3D = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Lockheed Martin\Prepar3D v3", "AppPath", Nothing)
         End If
 
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lockheed Martin\Prepar3D v3", "SetupPath", Nothing) Is Nothing Then
         Else
-            simroot_P3D = CType(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lockheed Martin\Prepar3D v3", "SetupPath", Nothing), String)
+            simroot_P3D = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Wow6432Node\Lockheed Martin\Prepar3D v3", "SetupPath", Nothing)
         End If
 
 
