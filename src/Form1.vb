@@ -59,7 +59,7 @@ Public Class Form1
         If simroot_FSX <> "" Then
             If System.IO.Directory.Exists(Оригинальные_текстуры_FSX) = False Then
                 ответ = MsgBox("Будет создана резервная копия папки TEXTURE симулятора FSX." + _
-                               vbNewLine + "В дальнейшем из этой папки можно будет восстановить оригинальные текстуры в любое время.", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Внимание!")
+                               vbNewLine + "В дальнейшем из этой папки можно будет восстановить оригинальные текстуры в любое время.", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information, "Внимание!")
                 Select Case ответ  'Присваиваем результаты MsgBox переменной и проверяем значение:
                     Case MsgBoxResult.Yes          'Если нажата кнопка "Да", создаём резервную копию
                         'Создаём папку архива оригинальных файлов
@@ -82,7 +82,7 @@ Public Class Form1
         If simroot_P3D <> "" Then
             If System.IO.Directory.Exists(Оригинальные_текстуры_P3D) = False Then
                 ответ = MsgBox("Будет создана резервная копия папки TEXTURE симулятора P3D." + _
-                               vbNewLine + "В дальнейшем из этой папки можно будет восстановить оригинальные текстуры в любое время.", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "Внимание!")
+                               vbNewLine + "В дальнейшем из этой папки можно будет восстановить оригинальные текстуры в любое время.", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information, "Внимание!")
                 Select Case ответ  'Присваиваем результаты MsgBox переменной и проверяем значение:
                     Case MsgBoxResult.Yes          'Если нажата кнопка "Да", создаём резервную копию
                         'Создаём папку архива оригинальных файлов
@@ -246,7 +246,7 @@ Public Class Form1
             Next
         End If
         количество_созданных_кнопок = 0                                 'очищаем количество имеющихся кнопок
-        For Each x In R                                                 'для каждой папки сета
+        For Each x In r                                                 'для каждой папки сета
             ' Part buttons are made for every subfolder except the full set and the preview
             ' images. The match is a substring test on the whole path.
             If InStr(x, "FULLSET") <> 0 Or InStr(x, "Preview") <> 0 Then Continue For      'исключаем из показа папку полного сета + папку превью
@@ -316,7 +316,7 @@ Public Class Form1
         MsgBox("Установка """ & На_кого_нажали.Text & """ выполнена успешно!", MsgBoxStyle.OkOnly, "Установщик сетов")
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Настройка.Click
+    Private Sub Button_Настройка_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Настройка.Click
         ' Removes the saved paths and set numbers before the folder dialog opens.
         IO.File.Delete(Файл_настроек)
         Настройка_папок()
@@ -324,9 +324,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button_Help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_help.Click
-        Dim myPath As String = System.Windows.Forms.Application.StartupPath
-        ' Style 1 opens the Explorer window normally and gives it focus.
-        Shell("explorer.exe " & myPath, 1)
+        Shell("explorer.exe " & Application.StartupPath, AppWinStyle.NormalFocus)
     End Sub
 
     Private Sub Button_Installset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Installset.Click
