@@ -28,7 +28,7 @@ Partial Class Form1
         Me.ColumnHeader2 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.Label_Foldername = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
-        Me.Button_preview = New System.Windows.Forms.Button()
+        Me.Button_previous = New System.Windows.Forms.Button()
         Me.Button_next = New System.Windows.Forms.Button()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
@@ -95,16 +95,16 @@ Partial Class Form1
         Me.PictureBox1.TabIndex = 2
         Me.PictureBox1.TabStop = False
         '
-        'Button_preview
+        'Button_previous
         '
-        Me.Button_preview.Enabled = False
-        Me.Button_preview.Location = New System.Drawing.Point(7, 224)
-        Me.Button_preview.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.Button_preview.Name = "Button_preview"
-        Me.Button_preview.Size = New System.Drawing.Size(30, 60)
-        Me.Button_preview.TabIndex = 3
-        Me.Button_preview.Text = "<"
-        Me.Button_preview.UseVisualStyleBackColor = True
+        Me.Button_previous.Enabled = False
+        Me.Button_previous.Location = New System.Drawing.Point(7, 224)
+        Me.Button_previous.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.Button_previous.Name = "Button_previous"
+        Me.Button_previous.Size = New System.Drawing.Size(30, 60)
+        Me.Button_previous.TabIndex = 3
+        Me.Button_previous.Text = "<"
+        Me.Button_previous.UseVisualStyleBackColor = True
         '
         'Button_next
         '
@@ -131,7 +131,7 @@ Partial Class Form1
         'GroupBox1
         '
         Me.GroupBox1.Controls.Add(Me.Button_next)
-        Me.GroupBox1.Controls.Add(Me.Button_preview)
+        Me.GroupBox1.Controls.Add(Me.Button_previous)
         Me.GroupBox1.Controls.Add(Me.Label_Foldername)
         Me.GroupBox1.Controls.Add(Me.RichTextBox1)
         Me.GroupBox1.Controls.Add(Me.PictureBox1)
@@ -317,7 +317,7 @@ Partial Class Form1
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents Label_Foldername As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents Button_preview As System.Windows.Forms.Button
+    Friend WithEvents Button_previous As System.Windows.Forms.Button
     Friend WithEvents Button_next As System.Windows.Forms.Button
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox

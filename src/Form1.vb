@@ -206,11 +206,11 @@ Public Class Form1
             Button_next.Enabled = True
         Else : Button_next.Enabled = False
         End If
-        Button_preview.Enabled = False
+        Button_previous.Enabled = False
     End Sub
 
     Private Sub Button_next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_next.Click
-        Button_preview.Enabled = True
+        Button_previous.Enabled = True
         номер_изображения_preview = номер_изображения_preview + 1
         PictureBox1.BackgroundImage = Image.FromFile(Изображения(номер_изображения_preview))
         ' The last image has index count-1. With 3 images, Next turns off at index 2.
@@ -220,13 +220,13 @@ Public Class Form1
         ListView1.Focus()
     End Sub
 
-    Private Sub Button_preview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_preview.Click
+    Private Sub Button_previous_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_previous.Click
         Button_next.Enabled = True
         номер_изображения_preview = номер_изображения_preview - 1
         PictureBox1.BackgroundImage = Image.FromFile(Изображения(номер_изображения_preview))
         ' Index 0 is the first image, so there is nothing earlier to show.
         If номер_изображения_preview = 0 Then
-            Button_preview.Enabled = False
+            Button_previous.Enabled = False
         End If
         ListView1.Focus()
     End Sub

@@ -29,16 +29,16 @@ Public Class SetTests
         Using form = Start(Press(DialogResult.OK), Apply)
             Choose(form, "Autumn")
             Dim widths As New List(Of Integer) From {form.PictureBox1.BackgroundImage.Width}
-            Assert.Equal({True, False}, {form.Button_next.Enabled, form.Button_preview.Enabled})
+            Assert.Equal({True, False}, {form.Button_next.Enabled, form.Button_previous.Enabled})
             form.Button_next.PerformClick() : widths.Add(form.PictureBox1.BackgroundImage.Width)
             form.Button_next.PerformClick() : widths.Add(form.PictureBox1.BackgroundImage.Width)
             Assert.Equal({11, 12, 13}, widths.OrderBy(Function(w) w))
-            Assert.Equal({False, True}, {form.Button_next.Enabled, form.Button_preview.Enabled})
-            form.Button_preview.PerformClick() : form.Button_preview.PerformClick()
+            Assert.Equal({False, True}, {form.Button_next.Enabled, form.Button_previous.Enabled})
+            form.Button_previous.PerformClick() : form.Button_previous.PerformClick()
             Assert.Equal(widths(0), form.PictureBox1.BackgroundImage.Width)
-            Assert.Equal({True, False}, {form.Button_next.Enabled, form.Button_preview.Enabled})
+            Assert.Equal({True, False}, {form.Button_next.Enabled, form.Button_previous.Enabled})
             Choose(form, "Single")
-            Assert.Equal({False, False}, {form.Button_next.Enabled, form.Button_preview.Enabled})
+            Assert.Equal({False, False}, {form.Button_next.Enabled, form.Button_previous.Enabled})
         End Using
     End Sub
 
